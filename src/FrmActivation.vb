@@ -144,6 +144,11 @@ Public Class FrmActivation
                     parameterLanguage = "parameterDesc" & language
                     SaveSetting("language", "SPA")
 
+                ElseIf rdoSpaMX.Checked = True Then
+                    language = "MX"
+                    parameterLanguage = "parameterDesc" & language
+                    SaveSetting("language", "MX")
+
                 End If
                 If ChkBoxAlwaysShow.Checked = True Then
                     SaveSetting("languageAlwaysShow", "true")
