@@ -7,7 +7,7 @@ Partial Public Class PrincipleMovieForm
     ''' point skips every later stage, shows its message and leaves the controls not yet reached as
     ''' the designer set them.
     ''' </summary>
-    Private Sub frm40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' An empty language puts "en" into _language, the value the click handlers below use as
         ' the folder name in the help-page path.
         If language = "" Then
@@ -156,7 +156,7 @@ Partial Public Class PrincipleMovieForm
     ''' resource\html\&lt;_language&gt;\N.htm under the executable's folder. N must match the
     ''' label's number so that the page belongs to the same principle as the name and the clip.
     ''' </summary>
-    Private Sub txtFB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB1.Click
         ' frmMain is reached through its default instance, so this acts on the application's main
         ' form.
         frmMain.WindowState = FormWindowState.Maximized
@@ -168,63 +168,63 @@ Partial Public Class PrincipleMovieForm
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "1" + ".htm")
     End Sub
 
-    Private Sub txtFB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB2.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 2.htm pairs with Rows(1) and clip 2.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "2" + ".htm")
     End Sub
 
-    Private Sub txtFB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB3.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 3.htm pairs with Rows(2) and clip 3.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "3" + ".htm")
     End Sub
 
-    Private Sub txtFB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB4.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 4.htm pairs with Rows(3) and clip 4.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "4" + ".htm")
     End Sub
 
-    Private Sub txtFB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB5.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 5.htm pairs with Rows(4) and clip 5.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "5" + ".htm")
     End Sub
 
-    Private Sub txtFB6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB6.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 6.htm pairs with Rows(5) and clip 6.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "6" + ".htm")
     End Sub
 
-    Private Sub txtFB7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB7.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 7.htm pairs with Rows(6) and clip 7.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "7" + ".htm")
     End Sub
 
-    Private Sub txtFB8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB8.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 8.htm pairs with Rows(7) and clip 8.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "8" + ".htm")
     End Sub
 
-    Private Sub txtFB9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB9.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 9.htm pairs with Rows(8) and clip 9.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "9" + ".htm")
     End Sub
 
-    Private Sub txtFB10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB10.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 10.htm pairs with Rows(9) and clip 10.swf; the number is concatenated as text, so
@@ -232,210 +232,210 @@ Partial Public Class PrincipleMovieForm
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "10" + ".htm")
     End Sub
 
-    Private Sub txtFB11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB11.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 11.htm pairs with Rows(10) and clip 11.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "11" + ".htm")
     End Sub
 
-    Private Sub txtFB12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB12.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 12.htm pairs with Rows(11) and clip 12.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "12" + ".htm")
     End Sub
 
-    Private Sub txtFB13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB13.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 13.htm pairs with Rows(12) and clip 13.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "13" + ".htm")
     End Sub
 
-    Private Sub txtFB14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB14.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 14.htm pairs with Rows(13) and clip 14.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "14" + ".htm")
     End Sub
 
-    Private Sub txtFB15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB15.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 15.htm pairs with Rows(14) and clip 15.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "15" + ".htm")
     End Sub
 
-    Private Sub txtFB16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB16.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 16.htm pairs with Rows(15) and clip 16.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "16" + ".htm")
     End Sub
 
-    Private Sub txtFB17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB17.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 17.htm pairs with Rows(16) and clip 17.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "17" + ".htm")
     End Sub
 
-    Private Sub txtFB18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB18.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 18.htm pairs with Rows(17) and clip 18.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "18" + ".htm")
     End Sub
 
-    Private Sub txtFB19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB19.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 19.htm pairs with Rows(18) and clip 19.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "19" + ".htm")
     End Sub
 
-    Private Sub txtFB20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB20.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 20.htm pairs with Rows(19) and clip 20.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "20" + ".htm")
     End Sub
 
-    Private Sub txtFB21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB21.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 21.htm pairs with Rows(20) and clip 21.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "21" + ".htm")
     End Sub
 
-    Private Sub txtFB22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB22.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 22.htm pairs with Rows(21) and clip 22.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "22" + ".htm")
     End Sub
 
-    Private Sub txtFB23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB23.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 23.htm pairs with Rows(22) and clip 23.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "23" + ".htm")
     End Sub
 
-    Private Sub txtFB24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB24.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 24.htm pairs with Rows(23) and clip 24.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "24" + ".htm")
     End Sub
 
-    Private Sub txtFB25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB25.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 25.htm pairs with Rows(24) and clip 25.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "25" + ".htm")
     End Sub
 
-    Private Sub txtFB26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB26.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 26.htm pairs with Rows(25) and clip 26.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "26" + ".htm")
     End Sub
 
-    Private Sub txtFB27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB27.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 27.htm pairs with Rows(26) and clip 27.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "27" + ".htm")
     End Sub
 
-    Private Sub txtFB28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB28.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 28.htm pairs with Rows(27) and clip 28.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "28" + ".htm")
     End Sub
 
-    Private Sub txtFB29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB29.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 29.htm pairs with Rows(28) and clip 29.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "29" + ".htm")
     End Sub
 
-    Private Sub txtFB30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB30.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 30.htm pairs with Rows(29) and clip 30.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "30" + ".htm")
     End Sub
 
-    Private Sub txtFB31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB31.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 31.htm pairs with Rows(30) and clip 31.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "31" + ".htm")
     End Sub
 
-    Private Sub txtFB32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB32.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 32.htm pairs with Rows(31) and clip 32.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "32" + ".htm")
     End Sub
 
-    Private Sub txtFB33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB33.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 33.htm pairs with Rows(32) and clip 33.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "33" + ".htm")
     End Sub
 
-    Private Sub txtFB34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB34.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 34.htm pairs with Rows(33) and clip 34.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "34" + ".htm")
     End Sub
 
-    Private Sub txtFB35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB35.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 35.htm pairs with Rows(34) and clip 35.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "35" + ".htm")
     End Sub
 
-    Private Sub txtFB36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB36.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 36.htm pairs with Rows(35) and clip 36.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "36" + ".htm")
     End Sub
 
-    Private Sub txtFB37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB37.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 37.htm pairs with Rows(36) and clip 37.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "37" + ".htm")
     End Sub
 
-    Private Sub txtFB38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB38.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 38.htm pairs with Rows(37) and clip 38.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "38" + ".htm")
     End Sub
 
-    Private Sub txtFB39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB39.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 39.htm pairs with Rows(38) and clip 39.swf.
         frmMain.openDetail(My.Application.Info.DirectoryPath + "\resource\html\" + _language + "\" + "39" + ".htm")
     End Sub
 
-    Private Sub txtFB40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFB40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFB40.Click
         frmMain.WindowState = FormWindowState.Maximized
         Me.WindowState = FormWindowState.Minimized
         ' Page 40.htm pairs with Rows(39) and clip 40.swf, the last entry in the grid; with
