@@ -17,6 +17,11 @@ Public Class ProgramTests
         End Using
     End Function
 
+    ''' <summary>Brings the window to the front and types the keys into it.</summary>
+    Private Shared Sub Press(ByVal window As String, ByVal keys As String)
+        Xdotool("windowactivate --sync " & window & " key --delay 200 " & keys)
+    End Sub
+
     ''' <summary>The shown window of this title that is not among those before, waited for up to 30 seconds.</summary>
     Private Shared Function NewWindow(ByVal title As String, ByVal before As String()) As String
         Dim until As Date = Now.AddSeconds(30)
@@ -50,12 +55,12 @@ Public Class ProgramTests
     Public Sub ExitAsksAndEndsTheProgramOnlyOnYes()
         Dim activation As String = StartProgram()
         ' The focus starts on Exit; in the question Yes comes first and No after it.
-        Xdotool("key --window " & activation & " Return")
-        Xdotool("key --window " & NewWindow("^MatrixPlus \+$", {}) & " Tab Return")
+        Press(activation, "Return")
+        Press(NewWindow("^MatrixPlus \+$", {}), "Tab Return")
         Assert.False(program.WaitForExit(3000))
         Assert.Contains(activation, Xdotool("search --onlyvisible --name """ & ActivationTitle & """"))
-        Xdotool("key --window " & activation & " Return")
-        Xdotool("key --window " & NewWindow("^MatrixPlus \+$", {}) & " Return")
+        Press(activation, "Return")
+        Press(NewWindow("^MatrixPlus \+$", {}), "Return")
         Assert.True(program.WaitForExit(10000))
     End Sub
 
@@ -64,8 +69,8 @@ Public Class ProgramTests
         SaveSetting("languageAlwaysShow", "false")
         Dim before As String() = Xdotool("search --name ""^Matrix\+$""")
         ' Go on the trial panel, next after Exit, goes straight on to the splash screen.
-        Xdotool("key --window " & StartProgram() & " Tab Return")
-        Xdotool("windowactivate --sync " & NewWindow("^Matrix\+$", before) & " key alt+F4")
+        Press(StartProgram(), "Tab Return")
+        Press(NewWindow("^Matrix\+$", before), "alt+F4")
         Assert.True(program.WaitForExit(10000))
     End Sub
 End Class
