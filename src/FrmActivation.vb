@@ -75,6 +75,8 @@ Public Class FrmActivation
                 Case "MX"
                     rdoSpaMX.Checked = True
             End Select
+            language = GetSetting("language")
+            parameterLanguage = "parameterDesc" & language
             If GetSetting("languageAlwaysShow") = "true" Then
                 Me.ChkBoxAlwaysShow.Checked = True
             Else

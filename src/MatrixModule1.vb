@@ -3,10 +3,9 @@
 ''' and the program's settings.
 ''' </summary>
 Module MatrixModule1
-    ' The language starts as the one saved at the last choice, so a start that skips the language
-    ' panel runs in it.
-    Public language As String = GetSetting("language")
-    Public parameterLanguage As String = "parameterDesc" & language
+    ' The language code ("" for English); FrmActivation sets it from the saved choice at start.
+    Public language As String = ""
+    Public parameterLanguage As String
     ' The help-page folder name of the language (see PrincipleMovieForm and frmMain).
     Public _language As String
     Public [lock] As Boolean

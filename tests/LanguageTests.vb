@@ -35,7 +35,7 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
-    Public Sub TrialGoShowsTheLanguagePanelUnlessItWasSavedNotToShow()
+    Public Sub TrialGoShowsTheLanguagePanelUnlessSavedNotToAndThenGoesOnInTheSavedLanguage()
         OnUi(Sub()
                  SaveSetting("languageAlwaysShow", "true")
                  Dim shown As FrmActivation = ShowActivation()
@@ -46,9 +46,12 @@ Public Class LanguageTests
                  shown.Close()
 
                  SaveSetting("languageAlwaysShow", "false")
+                 SaveSetting("language", "TUR")
+                 language = ""
                  My.Forms.frmMain = Nothing
                  Dim skipped As FrmActivation = ShowActivation()
                  skipped.btnTry.PerformClick()
+                 Assert.Equal("TUR", language)
                  Assert.False(skipped.Visible)
                  Assert.True(My.Forms.frmMain.Visible)
                  skipped.Close()
