@@ -59,7 +59,9 @@ Public Class FrmActivation
     End Sub
     Public Sub loadSetup()
         Try
-            Select Case GetSetting("language")
+            language = GetSetting("language")
+            parameterLanguage = "parameterDesc" & language
+            Select Case language
                 Case ""
                     rdoEnglish.Checked = True
                 Case "CHI"
@@ -75,8 +77,6 @@ Public Class FrmActivation
                 Case "MX"
                     rdoSpaMX.Checked = True
             End Select
-            language = GetSetting("language")
-            parameterLanguage = "parameterDesc" & language
             If GetSetting("languageAlwaysShow") = "true" Then
                 Me.ChkBoxAlwaysShow.Checked = True
             Else
