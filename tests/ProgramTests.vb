@@ -36,10 +36,15 @@ Public Class ProgramTests
     Private Function StartProgram() As String
         ClearTrial().Close()
         Dim before As String() = Xdotool("search --name """ & ActivationTitle & """")
-        Dim info As New ProcessStartInfo("mono", "MatrixV3.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
-        info.EnvironmentVariables("MONO_IOMAP") = "all"
-        program = Process.Start(info)
+        program = Process.Start(ProgramStart("MatrixV3.exe"))
         Return NewWindow(ActivationTitle, before)
+    End Function
+
+    ''' <summary>The program's start as the README gives it, with these arguments.</summary>
+    Private Shared Function ProgramStart(ByVal arguments As String) As ProcessStartInfo
+        Dim info As New ProcessStartInfo("mono", arguments) With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        Return info
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -49,6 +54,16 @@ Public Class ProgramTests
     <Fact>
     Public Sub StartShowsTheActivationWindow()
         Assert.NotNull(StartProgram())
+    End Sub
+
+    <Fact>
+    Public Sub TheUninstallSwitchAsksWindowsInstallerAndEnds()
+        Dim info As ProcessStartInfo = ProgramStart("MatrixV3.exe /u={1234-ABCD}")
+        info.RedirectStandardOutput = True
+        program = Process.Start(info)
+        Assert.True(program.WaitForExit(30000))
+        Assert.Equal(0, program.ExitCode)
+        Assert.Contains("/x {1234-ABCD}", program.StandardOutput.ReadToEnd())
     End Sub
 
     <Fact>
