@@ -12,6 +12,7 @@ Public Class frmMain
     End Sub
 
     Private Sub btnPrinciples_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrinciples.Click
+        PrincipleMovieForm.WindowState = FormWindowState.Normal
         PrincipleMovieForm.Show()
     End Sub
 

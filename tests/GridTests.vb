@@ -70,6 +70,12 @@ Public Class GridTests
                  WaitFor(Function() My.Forms.frmMain.Bounds.Contains(Screen.PrimaryScreen.WorkingArea) AndAlso grid.WindowState = FormWindowState.Minimized)
                  Assert.EndsWith("\resource\html\en\7.htm", My.Forms.frmMain.WebBrowser1.Url.OriginalString)
                  Assert.Contains("Nested doll", My.Forms.frmMain.WebBrowser1.Text)
+                 ' "40 Principles" brings the minimized grid back, and another name shows its page.
+                 My.Forms.frmMain.btnPrinciples.PerformClick()
+                 WaitFor(Function() grid.WindowState = FormWindowState.Normal)
+                 ClickOn(grid.txtFB26)
+                 Assert.EndsWith("\resource\html\en\26.htm", My.Forms.frmMain.WebBrowser1.Url.OriginalString)
+                 Assert.Contains("Copying", My.Forms.frmMain.WebBrowser1.Text)
              End Sub)
     End Sub
 
