@@ -31,15 +31,6 @@ Public Class GridTests
     End Sub
 
     <Fact>
-    Public Sub GermanNames()
-        OnUi(Sub()
-                 Dim grid As PrincipleMovieForm = OpenGrid("GER")
-                 Assert.Equal("Zerlegung", grid.txtFB1.Text)
-                 Assert.Equal("Verbundwerkstoffe", grid.txtFB40.Text)
-             End Sub)
-    End Sub
-
-    <Fact>
     Public Sub ALanguageWithoutAColumnShowsTheDatabaseErrorAndKeepsTheDesignerText()
         OnUi(Sub()
                  Dim message As String = Nothing
@@ -80,9 +71,11 @@ Public Class GridTests
     End Sub
 
     <Fact>
-    Public Sub GermanPagesComeFromTheirFolder()
+    Public Sub GermanNamesAndPagesComeFromTheirColumnAndFolder()
         OnUi(Sub()
                  Dim grid As PrincipleMovieForm = OpenGrid("GER")
+                 Assert.Equal("Zerlegung", grid.txtFB1.Text)
+                 Assert.Equal("Verbundwerkstoffe", grid.txtFB40.Text)
                  ClickOn(grid.txtFB7)
                  Assert.EndsWith("\resource\html\GER\7.htm", My.Forms.frmMain.WebBrowser1.Url.OriginalString)
                  Assert.Contains("Verschachtelung", My.Forms.frmMain.WebBrowser1.Text)
