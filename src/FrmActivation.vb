@@ -115,6 +115,7 @@ Public Class FrmActivation
         Try
             If (rdoEnglish.Checked = False And rdoGerman.Checked = False And rdoJapanese.Checked = False And rdoChinese.Checked = False And rdoTurkish.Checked = False And rdoSpanish.Checked = False And rdoSpaMX.Checked = False) Then
                 MsgBox("Please select the default language to use:", MsgBoxStyle.Information, "Matrix+")
+                Exit Sub
             Else
                 If rdoEnglish.Checked = True Then
                     language = ""
