@@ -42,7 +42,7 @@ Public Class FrmActivation
         End If
     End Sub
 
-    Private Sub FormActivation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmActivation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim f As New frmSplashScreen
         Try
             loadSetup()
@@ -110,7 +110,7 @@ Public Class FrmActivation
         End If
     End Sub
 
-    Private Sub GlassButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
+    Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         Dim f As New frmSplashScreen
         Try
             If (rdoEnglish.Checked = False And rdoGerman.Checked = False And rdoJapanese.Checked = False And rdoChinese.Checked = False And rdoTurkish.Checked = False And rdoSpanish.Checked = False And rdoSpaMX.Checked = False) Then

@@ -7,7 +7,7 @@ Partial Public Class PrincipleMovieForm
     ''' point skips every later stage, shows its message and leaves the controls not yet reached as
     ''' the designer set them.
     ''' </summary>
-    Private Sub frm40_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub PrincipleMovieForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' An empty language puts "en" into _language, the value the click handlers below use as
         ' the folder name in the help-page path.
         If language = "" Then
