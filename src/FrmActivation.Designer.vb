@@ -30,7 +30,7 @@ Partial Class FrmActivation
         Me.ColorWithAlpha3 = New BlueActivity.Controls.ColorWithAlpha
         Me.ColorWithAlpha4 = New BlueActivity.Controls.ColorWithAlpha
         Me.btnTry = New EnhancedGlassButton.GlassButton
-        Me.btnCopy = New EnhancedGlassButton.GlassButton
+        Me.btnTrialExit = New EnhancedGlassButton.GlassButton
         Me.Label1 = New System.Windows.Forms.Label
         Me.ColorWithAlpha5 = New BlueActivity.Controls.ColorWithAlpha
         Me.ColorWithAlpha6 = New BlueActivity.Controls.ColorWithAlpha
@@ -112,7 +112,7 @@ Partial Class FrmActivation
         Me.Panel3.Colors.Add(Me.ColorWithAlpha4)
         Me.Panel3.ContentPadding = New System.Windows.Forms.Padding(0)
         Me.Panel3.Controls.Add(Me.btnTry)
-        Me.Panel3.Controls.Add(Me.btnCopy)
+        Me.Panel3.Controls.Add(Me.btnTrialExit)
         Me.Panel3.Controls.Add(Me.Label1)
         Me.Panel3.CornerRadius = 20
         Me.Panel3.Corners = CType(15, BlueActivity.Controls.Corner)
@@ -159,19 +159,19 @@ Partial Class FrmActivation
         Me.btnTry.TabIndex = 35
         Me.btnTry.Text = "Go"
         '
-        'btnCopy
+        'btnTrialExit
         '
-        Me.btnCopy.BackColor = System.Drawing.Color.Purple
-        Me.btnCopy.CornerRadius = 15
-        Me.btnCopy.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnCopy.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btnCopy.ImageIndex = 7
-        Me.btnCopy.ImageList = Me.ImageList1
-        Me.btnCopy.Location = New System.Drawing.Point(210, 239)
-        Me.btnCopy.Name = "btnCopy"
-        Me.btnCopy.Size = New System.Drawing.Size(96, 33)
-        Me.btnCopy.TabIndex = 34
-        Me.btnCopy.Text = "Exit"
+        Me.btnTrialExit.BackColor = System.Drawing.Color.Purple
+        Me.btnTrialExit.CornerRadius = 15
+        Me.btnTrialExit.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnTrialExit.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnTrialExit.ImageIndex = 7
+        Me.btnTrialExit.ImageList = Me.ImageList1
+        Me.btnTrialExit.Location = New System.Drawing.Point(210, 239)
+        Me.btnTrialExit.Name = "btnTrialExit"
+        Me.btnTrialExit.Size = New System.Drawing.Size(96, 33)
+        Me.btnTrialExit.TabIndex = 34
+        Me.btnTrialExit.Text = "Exit"
         '
         'Label1
         '
@@ -477,7 +477,7 @@ Partial Class FrmActivation
     Friend WithEvents rdoEnglish As System.Windows.Forms.RadioButton
     Friend WithEvents ChkBoxAlwaysShow As System.Windows.Forms.CheckBox
     Friend WithEvents btnTry As EnhancedGlassButton.GlassButton
-    Friend WithEvents btnCopy As EnhancedGlassButton.GlassButton
+    Friend WithEvents btnTrialExit As EnhancedGlassButton.GlassButton
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents btnGo As EnhancedGlassButton.GlassButton
     Friend WithEvents btnExit As EnhancedGlassButton.GlassButton

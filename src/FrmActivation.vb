@@ -280,7 +280,7 @@ Public Class FrmActivation
     End Sub
 
 
-    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+    Private Sub btnTrialExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrialExit.Click
         If MsgBoxResult.Yes = MsgBox("Do you want to Exit?", vbQuestion + vbYesNo, "MatrixPlus +") Then
             End
         Else
