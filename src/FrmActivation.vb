@@ -7,7 +7,6 @@ Imports System.Text
 Imports Matrix_V3.MatrixModule1
 
 Public Class FrmActivation
-    Dim oledbconn As New OleDbConnection
     Public passPhrase As String = "PASSPHRASE_PLACEHOLDER"        ' can be any string
     Public saltValue As String = "SALT_PLACEHOLDER"        ' can be any string
     Public hashAlgorithm As String = "SHA1"             ' can be "MD5"
@@ -43,7 +42,6 @@ Public Class FrmActivation
     End Sub
 
     Private Sub FrmActivation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim f As New frmSplashScreen
         Try
             loadSetup()
             Label1.AutoSize = False

@@ -13,7 +13,7 @@ Partial Public Class PrincipleMovieForm
         If language = "" Then
             _language = "en"
         End If
-        Dim comd1 As New OleDb.OleDbCommand
+        Dim comd1 As OleDb.OleDbCommand
         Dim da1 As New OleDb.OleDbDataAdapter
         Dim ds1 As New DataSet
         Try
