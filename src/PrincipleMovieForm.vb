@@ -24,8 +24,8 @@ Partial Public Class PrincipleMovieForm
             oledbConn.Open()
             ' Only the column depends on the language: the suffix is appended to PrincipleNameTech
             ' inside square brackets. Doubling any ] keeps a suffix such as a]b inside one
-            ' identifier, giving [PrincipleNameTecha]]b] instead of ending the name early. With
-            ' "en" the text is SELECT [PrincipleNameTechen] FROM Principles.
+            ' identifier, giving [PrincipleNameTecha]]b] instead of ending the name early. For
+            ' English (language "") the text is SELECT [PrincipleNameTech] FROM Principles.
             oledbstr = "SELECT [PrincipleNameTech" + language.Replace("]", "]]") + "] FROM Principles"
             comd1.CommandText = oledbstr
             da1.SelectCommand = comd1
